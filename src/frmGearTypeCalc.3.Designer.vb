@@ -1,0 +1,64 @@
+Partial Class frmGearTypeCalc
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents picR00 As System.Windows.Forms.PictureBox
+    Friend WithEvents picL00 As System.Windows.Forms.PictureBox
+    Friend WithEvents cmd右桁送り As System.Windows.Forms.Button
+    Friend WithEvents cmd左桁送り As System.Windows.Forms.Button
+    Friend WithEvents cmd終了 As System.Windows.Forms.Button
+    Friend WithEvents pic乗除ＳＷ As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents test_lblレバーや指針の座標 As System.Windows.Forms.Label
+    Friend WithEvents pic処理速度ＳＷ As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdテスト As System.Windows.Forms.Button
+    Friend WithEvents lbl右エリア説明 As System.Windows.Forms.Label
+    Friend WithEvents lbl左エリア説明 As System.Windows.Forms.Label
+    Friend WithEvents lbl上エリア説明 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton13 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton14 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton15 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton16 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton17 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton18 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton19 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton20 As System.Windows.Forms.RadioButton
+    Friend WithEvents cmd左シフト As System.Windows.Forms.Button
+    Friend WithEvents cmd右シフト As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents cmdヘルプ As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents pic赤指針L左 As System.Windows.Forms.PictureBox
+    Friend WithEvents pic赤指針L右 As System.Windows.Forms.PictureBox
+    Friend WithEvents pic赤指針R左 As System.Windows.Forms.PictureBox
+    Friend WithEvents pic赤指針R右 As System.Windows.Forms.PictureBox
+    Friend WithEvents pic青指針_原本 As System.Windows.Forms.PictureBox
+    Friend WithEvents pic黄指針_原本 As System.Windows.Forms.PictureBox
+    Friend WithEvents cmd左端送り As System.Windows.Forms.Button
+    Friend WithEvents cmd右端送り As System.Windows.Forms.Button
+    Friend WithEvents chkSound As System.Windows.Forms.CheckBox
+    Friend WithEvents pic計算桁位置マーク As System.Windows.Forms.PictureBox
+    Friend WithEvents cmd困ったとき As System.Windows.Forms.Button
+
+End Class
