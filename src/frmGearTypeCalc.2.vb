@@ -470,6 +470,13 @@ Partial Public Class frmGearTypeCalc
 	End Sub
 	
 	'************************************************************************************************
+	'計算機上部を押した時の処理（ドラッグの掴み位置を記録）
+	'************************************************************************************************
+	Private Sub pic計算機上部_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic計算機上部.MouseDown
+		pubpoi_MousePoint = New System.Drawing.Point(e.X, e.Y)
+	End Sub
+	
+	'************************************************************************************************
 	'計算機上部を移動する場合の処理
 	'************************************************************************************************
 	Private Sub pic計算機上部_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic計算機上部.MouseMove

@@ -853,6 +853,17 @@ Public Class frmSoroban
 
     End Sub
 
+    Private Sub pic外枠_MouseDown _
+                    ( _
+                        ByVal sender As Object, _
+                        ByVal e As System.Windows.Forms.MouseEventArgs _
+                    )
+
+        'ドラッグの掴み位置を記録
+        pubpoi_MousePoint = New Point(e.X, e.Y)
+
+    End Sub
+
     Private Sub pic外枠_MouseMove _
                     ( _
                         ByVal sender As Object, _

@@ -15,7 +15,7 @@ Module modSoroban
     Public pic珠() As PictureBox
 
     Public str演算子 As String
-    Public mousePoint As Point
+    Public pubpoi_MousePoint As Point
     '
     Public Sub P100_ご破算で願いましては()
 
