@@ -287,25 +287,17 @@ Module modGearTypeCalc
 
     End Sub
 
+    'サウンド・チェックがＯＮのとき、音を鳴らす
     Public Sub W910_サウンド_ＳＷ_再生処理()
-        If frmGearTypeCalc.chkSound.Checked = True Then
-            Dim s As System.IO.Stream = My.Resources.ＳＷ
-            My.Computer.Audio.Play(s, AudioPlayMode.WaitToComplete)
-        End If
+        If frmGearTypeCalc.chkSound.Checked = True Then My.Computer.Audio.Play(My.Resources.ＳＷ, AudioPlayMode.WaitToComplete)
     End Sub
 
     Public Sub W930_サウンド_シャッ_再生処理()
-        If frmGearTypeCalc.chkSound.Checked = True Then
-            Dim s As System.IO.Stream = My.Resources.シャッ
-            My.Computer.Audio.Play(s, AudioPlayMode.WaitToComplete)
-        End If
+        If frmGearTypeCalc.chkSound.Checked = True Then My.Computer.Audio.Play(My.Resources.シャッ, AudioPlayMode.WaitToComplete)
     End Sub
 
     Public Sub W950_サウンド_チョッ_再生処理()
-        If frmGearTypeCalc.chkSound.Checked = True Then
-            Dim s As System.IO.Stream = My.Resources.チョッ
-            My.Computer.Audio.Play(s, AudioPlayMode.WaitToComplete)
-        End If
+        If frmGearTypeCalc.chkSound.Checked = True Then My.Computer.Audio.Play(My.Resources.チョッ, AudioPlayMode.WaitToComplete)
     End Sub
 
     ''' <summary>
@@ -326,7 +318,6 @@ Module modGearTypeCalc
         For Each ctl As Control In frmGearTypeCalc.Controls
             If TypeOf ctl Is RadioButton AndAlso CType(ctl, RadioButton).Checked Then str問題 = ctl.Text
         Next
-        If str問題 = "" Then Exit Sub
 
         '「(15)     203,008.343 /     825     =      246.071」から２つの数を取り出す
         str問題 = Mid(str問題, InStr(str問題, ")") + 1)
@@ -340,10 +331,9 @@ Module modGearTypeCalc
             strレバー = Trim(str項(1))
             str右 = Trim(str項(0))
             pubint_右小数点位置 = Z020_小数桁数(str右)
-            str右 = str右.Replace(".", "")
+            str右 = str右.Replace(".", "").PadLeft(20, "0"c)
             For int桁 As Integer = 1 To 20
-                int数字 = 0
-                If int桁 <= Len(str右) Then int数字 = Val(Mid(str右, Len(str右) - int桁 + 1, 1))
+                int数字 = Val(Mid(str右, 21 - int桁, 1))
                 W040_数字表示処理(picR(int桁), pubint_現表示値R(int桁), int数字)
                 pubint_現表示値R(int桁) = int数字
             Next
@@ -352,10 +342,9 @@ Module modGearTypeCalc
         'レバーと上ダイヤル、上の小数点
         pubint_上小数点位置 = Z020_小数桁数(strレバー)
         frmGearTypeCalc.pic指針U.Left = (9 - pubint_上小数点位置) * 16 + 469
-        strレバー = strレバー.Replace(".", "")
+        strレバー = strレバー.Replace(".", "").PadLeft(10, "0"c)
         For int桁 As Integer = 1 To 10
-            int数字 = 0
-            If int桁 <= Len(strレバー) Then int数字 = Val(Mid(strレバー, Len(strレバー) - int桁 + 1, 1))
+            int数字 = Val(Mid(strレバー, 11 - int桁, 1))
             W040_数字表示処理(picU(int桁), pubint_レバー値(int桁), int数字)
             W030_レバーセット処理(picレバー(int桁), int桁, int数字)
             pubint_現表示値U(int桁) = int数字
