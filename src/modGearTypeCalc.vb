@@ -135,8 +135,6 @@ Module modGearTypeCalc
         Dim int目盛 As Integer
 
         int目盛 = CInt((ctlレバー.Top - intレバー基準Top) / intレバー間隔)
-        If int目盛 < 0 Then int目盛 = 0
-        If int目盛 > 9 Then int目盛 = 9
 
         W030_レバーセット処理(ctlレバー, int桁, int目盛)
         picU(int桁).Image = picN(int目盛 * 8 + 1).Image
