@@ -686,6 +686,7 @@ Public Class frmSoroban
         pg.FillEllipse(Brushes.DarkGreen, 334, 2, 3, 3)
 
         pg.FillEllipse(Brushes.DarkGreen, 430, 2, 3, 3)
+        pg.Dispose()
 
         Application.DoEvents()
 
@@ -791,7 +792,8 @@ Public Class frmSoroban
 
         End Select
 
-        数値 = Format(計算結果, "0.000")
+        ' The rods hold digits only, so a negative result shows its size without the sign.
+        数値 = Format(Math.Abs(計算結果), "0.000")
         長さ = Len(数値)
         ' Format "0.000" always gives three decimals, rounded. Example: 12.5 becomes "12.500", so
         ' 長さ = 6, wa = 3, sss = 2, kkk = 3, ppp = 6.
@@ -799,8 +801,13 @@ Public Class frmSoroban
         sss = wa - 1
         kkk = 長さ - wa
         ' The integer digits fill columns ppp to 7 and the decimals fill columns 8 onward. For ppp
-        ' to stay at 0 or above, the integer part can have at most 8 characters.
+        ' to stay at 0 or above, the integer part can have at most 8 characters. A longer one is
+        ' not placed, and the beads stay as they were.
         ppp = 8 - sss
+        If ppp < 0 Then
+            MsgBox("計算結果の整数部が８桁を超えるため、算盤に置けません。", MsgBoxStyle.Exclamation, Me.Text)
+            Exit Sub
+        End If
 
         ' Clearing first leaves every column outside the result empty, rather than keeping beads
         ' from earlier input.
@@ -840,13 +847,18 @@ Public Class frmSoroban
 
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Right
-                ChDrive("c:")
-                ChDir("\")
+                ' Where the drive, the folder or the program is missing, the right click does
+                ' nothing.
+                Try
+                    ChDrive("c:")
+                    ChDir("\")
 
-                ChDir("C:\Program Files (x86)\Microsoft Visual Studio 8\Common7\IDE\")
-                Application.DoEvents()
+                    ChDir("C:\Program Files (x86)\Microsoft Visual Studio 8\Common7\IDE\")
+                    Application.DoEvents()
 
-                結果 = Shell("C:\Program Files (x86)\Microsoft Visual Studio 8\Common7\IDE\devenv.exe C:\AnVb\VBAP2005\soroban\soroban.vbproj", AppWinStyle.NormalFocus)
+                    結果 = Shell("C:\Program Files (x86)\Microsoft Visual Studio 8\Common7\IDE\devenv.exe C:\AnVb\VBAP2005\soroban\soroban.vbproj", AppWinStyle.NormalFocus)
+                Catch ex As System.IO.IOException
+                End Try
 
 
         End Select

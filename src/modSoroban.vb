@@ -33,7 +33,9 @@ Module modSoroban
         grf白線.FillEllipse(Brushes.DarkGreen, 142, 2, 4, 3)
         grf白線.FillEllipse(Brushes.Red, 238, 2, 4, 3)
         grf白線.FillEllipse(Brushes.DarkGreen, 334, 2, 4, 3)
-        grf白線.FillEllipse(Brushes.DarkGreen, 430, 2, 3, 3)
+        grf白線.FillEllipse(Brushes.DarkGreen, 430, 2, 4, 3)
+        grf外枠.Dispose()
+        grf白線.Dispose()
         'pic桁 pic珠
         For i As Integer = 0 To 14
             pic桁(i).Image = pic珠(0).Image
@@ -261,7 +263,7 @@ Module modSoroban
                 ' With the top bead down, clicking an unraised lower bead keeps the 5 whatever the
                 ' button. For example, value 5 with Y 91 To 108 gives 8.
                 Select Case intMouseY
-                    Case 46 To 63
+                    Case 55 To 72
                         '6
                         pic桁(int桁位置).Image = pic珠(6).Image
                         int値(int桁位置) = 6

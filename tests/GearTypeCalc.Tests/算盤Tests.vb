@@ -5,6 +5,10 @@ Public Class 算盤Tests
 
     Private Sub 算盤を開く()
         発生(計算機.cmd困ったとき, "Click")
+        '表示後のタイマーによるご破算を済ませる
+        Do While 算盤.Timer1.Enabled
+            Application.DoEvents()
+        Loop
     End Sub
 
     '桁の珠を、フォーム上の高さ y でクリックする（ハンドラはカーソル位置から y を読む）
@@ -49,6 +53,12 @@ Public Class 算盤Tests
                 'どの珠にも当たらなければ変わらない
                 珠(2, 40, MouseButtons.Left)
                 Assert.Equal(0, int値(2))
+                '5 の桁：一つ目の珠は 55～72
+                珠(3, 20, MouseButtons.Left)
+                珠(3, 50, MouseButtons.Left)
+                Assert.Equal(5, int値(3))
+                珠(3, 66, MouseButtons.Left)
+                Assert.Equal(6, int値(3))
                 発生(算盤.cmdご破算, "Click")
                 Assert.True(int値.All(Function(v) v = 0))
                 Assert.Same(pic珠(0).Image, pic桁(1).Image)
@@ -82,6 +92,27 @@ Public Class 算盤Tests
                 算盤.txt被数.Text = "7"
                 発生(算盤.cmd計算, "Click")
                 Assert.Equal(7, int値(7))
+                '負の結果は符号を除いて置く
+                算盤.txt数.Text = "9"
+                発生(算盤.cmd計算, "Click")
+                Assert.Equal({0, 2, 0}, int値.Skip(6).Take(3).ToArray())
+                '整数部が８桁を超えると置かずに知らせる
+                発生(算盤.cmd乗算, "Click")
+                算盤.txt被数.Text = "12345"
+                算盤.txt数.Text = "67890"
+                Dim 閉じる As New Timer With {.Interval = 500}
+                Dim 知らせ As String = Nothing
+                AddHandler 閉じる.Tick,
+                    Sub()
+                        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                            If frm.Modal Then 知らせ = frm.Text : frm.Close()
+                        Next
+                    End Sub
+                閉じる.Start()
+                発生(算盤.cmd計算, "Click")
+                閉じる.Dispose()
+                Assert.Equal(算盤.Text, 知らせ)
+                Assert.Equal(2, int値(7))
             End Sub)
     End Sub
 
@@ -113,6 +144,9 @@ Public Class 算盤Tests
                     マウス(組.Item2, "MouseMove", 150, 150, MouseButtons.None)
                     Assert.Equal(New Point(元.X + 30, 元.Y + 10), 組.Item1.Location)
                 Next
+                '枠の右クリックは、開発環境の無い機械では何もしない
+                マウス(算盤.pic外枠, "MouseClick", 100, 100, MouseButtons.Right)
+                Assert.True(算盤.Visible)
             End Sub)
     End Sub
 
