@@ -286,28 +286,27 @@ Partial Public Class frmGearTypeCalc
     End Sub
 
     ''********************************************************************************
-    '' 名称        ： 左端へボタンをクリックしたときのイベント
+    '' 名称        ： 右端送りボタンをクリックしたときのイベント
     '' 呼び出し元  ：
-    '' 解説        ： 左端へボタンをクリックしたときの処理
+    '' 解説        ： 右端送りボタンをクリックしたときの処理
     ''********************************************************************************
-    Private Sub cmd左端へ_MouseDown(ByVal sender As System.Object, _
+    Private Sub cmd右端送り_MouseDown(ByVal sender As System.Object, _
                 ByVal e As System.Windows.Forms.MouseEventArgs) _
                 Handles cmd右端送り.MouseDown
 
         ' Press effect: MouseDown moves the button 1 px right and down, and MouseUp moves it back.
         ' The two offsets must stay equal and opposite, or the button drifts 1 px on every press.
-        ' These handlers move the control named in Handles, cmd右端送り.
         cmd右端送り.Left = cmd右端送り.Left + 1
         cmd右端送り.Top = cmd右端送り.Top + 1
 
     End Sub
 
     ''********************************************************************************
-    '' 名称        ： 左端へボタンを離したときのイベント
+    '' 名称        ： 右端送りボタンを離したときのイベント
     '' 呼び出し元  ：
-    '' 解説        ： 左端へボタンを離したときの処理
+    '' 解説        ： 右端送りボタンを離したときの処理
     ''********************************************************************************
-    Private Sub cmd左端へ_MouseUp(ByVal sender As System.Object, _
+    Private Sub cmd右端送り_MouseUp(ByVal sender As System.Object, _
                 ByVal e As System.Windows.Forms.MouseEventArgs) _
                 Handles cmd右端送り.MouseUp
 
@@ -319,11 +318,11 @@ Partial Public Class frmGearTypeCalc
     End Sub
 
     ''********************************************************************************
-    '' 名称        ： 左へボタンをクリックしたときのイベント
+    '' 名称        ： 右桁送りボタンをクリックしたときのイベント
     '' 呼び出し元  ：
-    '' 解説        ： 左へボタンをクリックしたときの処理
+    '' 解説        ： 右桁送りボタンをクリックしたときの処理
     ''********************************************************************************
-    Private Sub cmd左へ_MouseDown(ByVal sender As System.Object, _
+    Private Sub cmd右桁送り_MouseDown(ByVal sender As System.Object, _
                 ByVal e As System.Windows.Forms.MouseEventArgs) _
                 Handles cmd右桁送り.MouseDown
 
@@ -335,11 +334,11 @@ Partial Public Class frmGearTypeCalc
     End Sub
 
     ''********************************************************************************
-    '' 名称        ： 左へボタンを離したときのイベント
+    '' 名称        ： 右桁送りボタンを離したときのイベント
     '' 呼び出し元  ：
-    '' 解説        ： 左へボタンを離したときの処理
+    '' 解説        ： 右桁送りボタンを離したときの処理
     ''********************************************************************************
-    Private Sub cmd左へ_MouseUp(ByVal sender As System.Object, _
+    Private Sub cmd右桁送り_MouseUp(ByVal sender As System.Object, _
                 ByVal e As System.Windows.Forms.MouseEventArgs) _
                 Handles cmd右桁送り.MouseUp
 
@@ -349,11 +348,11 @@ Partial Public Class frmGearTypeCalc
     End Sub
 
     ''********************************************************************************
-    '' 名称        ： 右端へボタンをクリックしたときのイベント
+    '' 名称        ： 左端送りボタンをクリックしたときのイベント
     '' 呼び出し元  ：
-    '' 解説        ： 右端へボタンをクリックしたときの処理
+    '' 解説        ： 左端送りボタンをクリックしたときの処理
     ''********************************************************************************
-    Private Sub cmd右端へ_MouseDown(ByVal sender As System.Object, _
+    Private Sub cmd左端送り_MouseDown(ByVal sender As System.Object, _
                 ByVal e As System.Windows.Forms.MouseEventArgs) _
                 Handles cmd左端送り.MouseDown
 
@@ -364,11 +363,11 @@ Partial Public Class frmGearTypeCalc
     End Sub
 
     ''********************************************************************************
-    '' 名称        ： 右端へボタンを離したとき
+    '' 名称        ： 左端送りボタンを離したとき
     '' 呼び出し元  ：
-    '' 解説        ： 右端へボタンを離したときの処理
+    '' 解説        ： 左端送りボタンを離したときの処理
     ''********************************************************************************
-    Private Sub cmd右端へ_MouseUp(ByVal sender As System.Object, _
+    Private Sub cmd左端送り_MouseUp(ByVal sender As System.Object, _
                 ByVal e As System.Windows.Forms.MouseEventArgs) _
                 Handles cmd左端送り.MouseUp
 
@@ -378,11 +377,11 @@ Partial Public Class frmGearTypeCalc
     End Sub
 
     ''********************************************************************************
-    '' 名称        ： 右へボタンをクリックしたときのイベント
+    '' 名称        ： 左桁送りボタンをクリックしたときのイベント
     '' 呼び出し元  ：
-    '' 解説        ： 右へボタンをクリックしたときの処理
+    '' 解説        ： 左桁送りボタンをクリックしたときの処理
     ''********************************************************************************
-    Private Sub cmd右へ_MouseDown(ByVal sender As System.Object, _
+    Private Sub cmd左桁送り_MouseDown(ByVal sender As System.Object, _
                 ByVal e As System.Windows.Forms.MouseEventArgs) _
                 Handles cmd左桁送り.MouseDown
 
@@ -393,11 +392,11 @@ Partial Public Class frmGearTypeCalc
     End Sub
 
     ''********************************************************************************
-    '' 名称        ： 右へボタンを離したとき
+    '' 名称        ： 左桁送りボタンを離したとき
     '' 呼び出し元  ：
-    '' 解説        ： 右へボタンを離したときの処理
+    '' 解説        ： 左桁送りボタンを離したときの処理
     ''********************************************************************************
-    Private Sub cmd右へ_MouseUp(ByVal sender As System.Object, _
+    Private Sub cmd左桁送り_MouseUp(ByVal sender As System.Object, _
                 ByVal e As System.Windows.Forms.MouseEventArgs) _
                 Handles cmd左桁送り.MouseUp
 
