@@ -289,42 +289,38 @@ Partial Public Class frmGearTypeCalc
 		Dim i As Double = 35187
 		Dim j As Integer
 		Dim intLen As Integer
-		Dim intIndex255 As Integer
-		Dim intNum As Integer
-		Dim test_picR As Object
+		Dim int桁 As Integer
 		Const intINDEXNUM As Integer = 20
 		' Size 22 gives indexes 0 to 21, of which only 1 to 20 are used.
 		Dim str右値(intINDEXNUM + 1) As String  '文字列格納用
 		Dim strValue As String
 		
 		intLen = 0
-		intNum = 0
-		intIndex255 = 0
+		int桁 = 0
 		
 		'数値を文字変数に格納
 		strValue = Trim(Str(i))  '　」なしの文字
 		intLen = Len(strValue)  '文字列の桁数
 		'空白を「0」で置き換え
-		For intIndex255 = 1 To intINDEXNUM
-			str右値(intIndex255) = "0"
-		Next intIndex255
+		For int桁 = 1 To intINDEXNUM
+			str右値(int桁) = "0"
+		Next int桁
 		
 		'１文字づつバラバラにする
-		intIndex255 = 0
+		int桁 = 0
 		' Digits are stored in reverse so that index 1 is the units column. For 35187, indexes 1
 		' to 5 get 7, 8, 1, 5, 3, and the "0" prefill stays in 6 to 20.
 		For j = intLen To 1 Step -1
-			intIndex255 = intIndex255 + 1
-			str右値(intIndex255) = Mid(strValue, j, 1)
+			int桁 = int桁 + 1
+			str右値(int桁) = Mid(strValue, j, 1)
 		Next j
 		
-		For intIndex255 = 1 To intINDEXNUM
-			test_picR = picR(intIndex255)
+		For int桁 = 1 To intINDEXNUM
 			' W040 receives the old value before the next line overwrites pubint_現表示値R. Swapping
 			' the two lines would pass the new value as the old one.
-			Call W040_数字表示処理(test_picR, pubint_現表示値R(intIndex255), Val(str右値(intIndex255)))
-			pubint_現表示値R(intIndex255) = Val(str右値(intIndex255))
-		Next intIndex255
+			Call W040_数字表示処理(picR(int桁), pubint_現表示値R(int桁), Val(str右値(int桁)))
+			pubint_現表示値R(int桁) = Val(str右値(int桁))
+		Next int桁
 	End Sub
 	
 	''' <summary>
@@ -335,14 +331,13 @@ Partial Public Class frmGearTypeCalc
 		Dim i As Double = 0
 		Dim intIndex As Integer
 		Dim intLen As Integer
-		Dim intIndex255 As Integer
-		Dim test_picR As Object
+		Dim int桁 As Integer
 		Const intINDEXNUM As Integer = 20
 		Dim str右値(intINDEXNUM + 1) As String  '文字列格納用
 		Dim strValue As String
 		
 		intLen = 0
-		intIndex255 = 0
+		int桁 = 0
 		
 		'数値を文字変数に格納
 		strValue = Trim(Str(i))  '　」なしの文字
@@ -354,13 +349,12 @@ Partial Public Class frmGearTypeCalc
 		
 		'１文字づつバラバラにする
 		For intIndex = intLen To 1 Step -1
-			intIndex255 = intIndex255 + 1
-			str右値(intIndex255) = Mid(strValue, intIndex, 1)
+			int桁 = int桁 + 1
+			str右値(int桁) = Mid(strValue, intIndex, 1)
 		Next intIndex
 		
 		For intIndex = 1 To intINDEXNUM
-			test_picR = picR(intIndex)
-			Call W040_数字表示処理(test_picR, pubint_現表示値R(intIndex), Val(str右値(intIndex)))
+			Call W040_数字表示処理(picR(intIndex), pubint_現表示値R(intIndex), Val(str右値(intIndex)))
 			pubint_現表示値R(intIndex) = Val(str右値(intIndex))
 		Next intIndex
 	End Sub
@@ -369,9 +363,6 @@ Partial Public Class frmGearTypeCalc
 	'上ツマミをクリックした時の処理
 	'************************************************************************************************
 	Private Sub pic計算機上部_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic計算機上部.MouseClick
-		Dim ls_X As Integer
-		Dim ls_Y As Integer
-		
 		' 99 means no column or row was hit; any value from 0 to 10 would be taken as a real
 		' position.
 		Dim intXnum As Integer = 99
@@ -381,18 +372,11 @@ Partial Public Class frmGearTypeCalc
 		Dim intYkijunTop As Integer = 92
 		
 		
-		'******************************
-		'クリックした位置を取得
-		'******************************
-		Dim point As System.Drawing.Point = New System.Drawing.Point(e.X, e.Y)
-		ls_X = point.X
-		ls_Y = point.Y
-		
 		'X位置で上段のどのダイヤルかを決める
 		'Xと上ダイヤルの　Image　を対応させる（上段の説明は小から大へ、Xが小さくなる）
 		'ダイヤル上ツマミのX座標範囲を決める
 		'X座標がダイヤル・ツマミの段の中にあるかを判断
-		Select Case ls_X
+		Select Case e.X
 			' e.X is measured inside pic計算機上部, so each bound is a form X (such as 40 + 424) moved
 			' into the box by subtracting its Left. With Left = 424, column 10 spans 40 to 52.
 			' Columns are 13 pixels wide on a 16-pixel pitch, so a click in a 3-pixel gap matches
@@ -428,7 +412,7 @@ Partial Public Class frmGearTypeCalc
 		'Yと上ダイヤルの　Image　を対応させる（Yが小さくなる）
 		'目盛り・ツマミの範囲を決める
 		'Y座標が目盛り・ツマミの中にあるかを判断
-		Select Case ls_Y
+		Select Case e.Y
 			' Rows sit on an 18-pixel pitch from intYkijunTop with no gaps: row 0 is 92 to 108,
 			' row 1 is 109 to 126, and row 9 is 253 to 269. The lever is placed at intYnum * 18 +
 			' intYkijunTop after the click, so changing this pitch without that placement puts the
@@ -483,14 +467,11 @@ Partial Public Class frmGearTypeCalc
 		'******************************
 		'座標確認処理
 		'******************************
-		'クリックした位置を取得
-		Dim point As System.Drawing.Point = New System.Drawing.Point(e.X, e.Y)
-		
 		'X,Y座標をラベルに表示
-		test_lblＸ座標.Text = CType(point.X, String)
+		test_lblＸ座標.Text = CType(e.X, String)
 		' Pointer coordinates go to the test labels on every move, whether or not a button is
 		' pressed.
-		test_lblＹ座標.Text = CType(point.Y, String)
+		test_lblＹ座標.Text = CType(e.Y, String)
 		
 		'******************************
 		'マウス処理
@@ -505,7 +486,7 @@ Partial Public Class frmGearTypeCalc
 			' from the same grab point. When no drag is under way, the area 280 < X < 460, 80 < Y
 			' < 270 keeps the default arrow over the digits, and the open hand shows elsewhere.
 			Cursor.Current = New Cursor(My.Resources.手ぐー.Handle)
-		ElseIf (point.X > 280 And point.X < 460 And point.Y > 80 And point.Y < 270) Then
+		ElseIf (e.X > 280 And e.X < 460 And e.Y > 80 And e.Y < 270) Then
 			'上部の数字の上では・・・
 			Cursor.Current = Cursors.Default
 		Else
@@ -532,23 +513,11 @@ Partial Public Class frmGearTypeCalc
 	''' picレバー00 has no handlers.
 	''' </summary>
 	Private Sub picレバー01_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー01.MouseMove
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		Dim int_Y As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 1
-		int_Y = e.Y
-		Call W050_レバー_MouseMove処理(ctl_upper, int_upper_inum, int_Y)
+		Call W050_レバー_MouseMove処理(CType(sender, Control), 1, e.Y)
 	End Sub
 	
 	Private Sub picレバー01_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー01.MouseUp
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 1
-		Call W060_レバー_MouseUp処理(ctl_upper, int_upper_inum)
+		Call W060_レバー_MouseUp処理(CType(sender, Control), 1)
 	End Sub
 	
 	Private Sub picレバー02_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー02.MouseDown
@@ -557,23 +526,11 @@ Partial Public Class frmGearTypeCalc
 	End Sub
 	
 	Private Sub picレバー02_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー02.MouseMove
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		Dim int_Y As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 2
-		int_Y = e.Y
-		Call W050_レバー_MouseMove処理(ctl_upper, int_upper_inum, int_Y)
+		Call W050_レバー_MouseMove処理(CType(sender, Control), 2, e.Y)
 	End Sub
 	
 	Private Sub picレバー02_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー02.MouseUp
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 2
-		Call W060_レバー_MouseUp処理(ctl_upper, int_upper_inum)
+		Call W060_レバー_MouseUp処理(CType(sender, Control), 2)
 	End Sub
 	
 	Private Sub picレバー03_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー03.MouseDown
@@ -582,23 +539,11 @@ Partial Public Class frmGearTypeCalc
 	End Sub
 	
 	Private Sub picレバー03_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー03.MouseMove
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		Dim int_Y As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 3
-		int_Y = e.Y
-		Call W050_レバー_MouseMove処理(ctl_upper, int_upper_inum, int_Y)
+		Call W050_レバー_MouseMove処理(CType(sender, Control), 3, e.Y)
 	End Sub
 	
 	Private Sub picレバー03_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー03.MouseUp
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 3
-		Call W060_レバー_MouseUp処理(ctl_upper, int_upper_inum)
+		Call W060_レバー_MouseUp処理(CType(sender, Control), 3)
 	End Sub
 	
 	Private Sub picレバー04_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー04.MouseDown
@@ -607,23 +552,11 @@ Partial Public Class frmGearTypeCalc
 	End Sub
 	
 	Private Sub picレバー04_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー04.MouseMove
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		Dim int_Y As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 4
-		int_Y = e.Y
-		Call W050_レバー_MouseMove処理(ctl_upper, int_upper_inum, int_Y)
+		Call W050_レバー_MouseMove処理(CType(sender, Control), 4, e.Y)
 	End Sub
 	
 	Private Sub picレバー04_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー04.MouseUp
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 4
-		Call W060_レバー_MouseUp処理(ctl_upper, int_upper_inum)
+		Call W060_レバー_MouseUp処理(CType(sender, Control), 4)
 	End Sub
 	
 	Private Sub picレバー05_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー05.MouseDown
@@ -632,23 +565,11 @@ Partial Public Class frmGearTypeCalc
 	End Sub
 	
 	Private Sub picレバー05_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー05.MouseMove
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		Dim int_Y As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 5
-		int_Y = e.Y
-		Call W050_レバー_MouseMove処理(ctl_upper, int_upper_inum, int_Y)
+		Call W050_レバー_MouseMove処理(CType(sender, Control), 5, e.Y)
 	End Sub
 	
 	Private Sub picレバー05_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー05.MouseUp
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 5
-		Call W060_レバー_MouseUp処理(ctl_upper, int_upper_inum)
+		Call W060_レバー_MouseUp処理(CType(sender, Control), 5)
 	End Sub
 	
 	Private Sub picレバー06_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー06.MouseDown
@@ -657,23 +578,11 @@ Partial Public Class frmGearTypeCalc
 	End Sub
 	
 	Private Sub picレバー06_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー06.MouseMove
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		Dim int_Y As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 6
-		int_Y = e.Y
-		Call W050_レバー_MouseMove処理(ctl_upper, int_upper_inum, int_Y)
+		Call W050_レバー_MouseMove処理(CType(sender, Control), 6, e.Y)
 	End Sub
 	
 	Private Sub picレバー06_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー06.MouseUp
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 6
-		Call W060_レバー_MouseUp処理(ctl_upper, int_upper_inum)
+		Call W060_レバー_MouseUp処理(CType(sender, Control), 6)
 	End Sub
 	
 	Private Sub picレバー07_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー07.MouseDown
@@ -682,23 +591,11 @@ Partial Public Class frmGearTypeCalc
 	End Sub
 	
 	Private Sub picレバー07_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー07.MouseMove
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		Dim int_Y As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 7
-		int_Y = e.Y
-		Call W050_レバー_MouseMove処理(ctl_upper, int_upper_inum, int_Y)
+		Call W050_レバー_MouseMove処理(CType(sender, Control), 7, e.Y)
 	End Sub
 	
 	Private Sub picレバー07_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー07.MouseUp
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 7
-		Call W060_レバー_MouseUp処理(ctl_upper, int_upper_inum)
+		Call W060_レバー_MouseUp処理(CType(sender, Control), 7)
 	End Sub
 	
 	Private Sub picレバー08_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー08.MouseDown
@@ -707,23 +604,11 @@ Partial Public Class frmGearTypeCalc
 	End Sub
 	
 	Private Sub picレバー08_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー08.MouseMove
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		Dim int_Y As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 8
-		int_Y = e.Y
-		Call W050_レバー_MouseMove処理(ctl_upper, int_upper_inum, int_Y)
+		Call W050_レバー_MouseMove処理(CType(sender, Control), 8, e.Y)
 	End Sub
 	
 	Private Sub picレバー08_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー08.MouseUp
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 8
-		Call W060_レバー_MouseUp処理(ctl_upper, int_upper_inum)
+		Call W060_レバー_MouseUp処理(CType(sender, Control), 8)
 	End Sub
 	
 	Private Sub picレバー09_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー09.MouseDown
@@ -732,23 +617,11 @@ Partial Public Class frmGearTypeCalc
 	End Sub
 	
 	Private Sub picレバー09_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー09.MouseMove
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		Dim int_Y As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 9
-		int_Y = e.Y
-		Call W050_レバー_MouseMove処理(ctl_upper, int_upper_inum, int_Y)
+		Call W050_レバー_MouseMove処理(CType(sender, Control), 9, e.Y)
 	End Sub
 	
 	Private Sub picレバー09_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー09.MouseUp
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 9
-		Call W060_レバー_MouseUp処理(ctl_upper, int_upper_inum)
+		Call W060_レバー_MouseUp処理(CType(sender, Control), 9)
 	End Sub
 	
 	Private Sub picレバー10_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー10.MouseDown
@@ -757,22 +630,10 @@ Partial Public Class frmGearTypeCalc
 	End Sub
 	
 	Private Sub picレバー10_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー10.MouseMove
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		Dim int_Y As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 10
-		int_Y = e.Y
-		Call W050_レバー_MouseMove処理(ctl_upper, int_upper_inum, int_Y)
+		Call W050_レバー_MouseMove処理(CType(sender, Control), 10, e.Y)
 	End Sub
 	
 	Private Sub picレバー10_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picレバー10.MouseUp
-		Dim ctl_upper As Control
-		Dim int_upper_inum As Integer
-		
-		ctl_upper = CType(sender,Control)
-		int_upper_inum = 10
-		Call W060_レバー_MouseUp処理(ctl_upper, int_upper_inum)
+		Call W060_レバー_MouseUp処理(CType(sender, Control), 10)
 	End Sub
 End Class
