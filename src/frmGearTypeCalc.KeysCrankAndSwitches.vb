@@ -12,7 +12,6 @@ Partial Public Class frmGearTypeCalc
         Dim Duration As Integer
         Dim str_1st As String
         Dim str_値 As String
-        Dim obj As Object, obj_U As Object
         Dim arry_表示値(0 To 21) As String
 
 
@@ -66,11 +65,9 @@ Partial Public Class frmGearTypeCalc
             End If
 
             '■値を設定していく
-            obj = picレバー(int_loop)
-            W020_レバー戻し処理(obj)
-            obj_U = picU(int_loop)
+            W020_レバー戻し処理(picレバー(int_loop))
             '現指針が小数点の右か左かを判定して適切な個所に指針を移動する
-            W040_数字表示処理(obj_U, pubint_レバー値(int_loop), Val(arry_表示値(int_loop)))
+            W040_数字表示処理(picU(int_loop), pubint_レバー値(int_loop), Val(arry_表示値(int_loop)))
             pubint_レバー値(int_loop) = Val(arry_表示値(int_loop))
             pubint_現表示値U(int_loop) = Val(arry_表示値(int_loop))
         Next
@@ -84,13 +81,11 @@ Partial Public Class frmGearTypeCalc
         Dim int_Top As Integer
         Dim int_Height As Integer = 20
         Dim int_loop As Integer
-        Dim int_Left As Integer
         Dim int_LenSum As Integer
         Dim int_Current As Integer
         Dim Duration As Integer
         Dim str_1st As String
         Dim str_値 As String
-        Dim obj As Object
         Dim arry_表示値(0 To 21) As String
 
 
@@ -100,8 +95,6 @@ Partial Public Class frmGearTypeCalc
 
 
         str_1st = "1st"
-
-        int_Left = 101
 
         '■指定の高さだけ上がりきったら、下がって、停止
         int_Top = picLClear.Top
@@ -139,8 +132,7 @@ Partial Public Class frmGearTypeCalc
             End If
 
             '■値を設定していく
-            obj = picL(int_loop)
-            W040_数字表示処理(obj, pubint_現表示値L(int_loop), Val(arry_表示値(int_loop)))
+            W040_数字表示処理(picL(int_loop), pubint_現表示値L(int_loop), Val(arry_表示値(int_loop)))
             pubint_現表示値L(int_loop) = Val(arry_表示値(int_loop))
 
         Next
@@ -158,13 +150,11 @@ Partial Public Class frmGearTypeCalc
         Dim int_Top As Integer
         Dim int_Height As Integer = 20
         Dim int_loop As Integer
-        Dim int_Left As Integer
         Dim int_LenSum As Integer
         Dim int_Current As Integer
         Dim Duration As Integer
         Dim str_1st As String
         Dim str_値 As String
-        Dim obj As Object
         Dim arry_表示値(0 To 21) As String
 
 
@@ -174,8 +164,6 @@ Partial Public Class frmGearTypeCalc
 
 
         str_1st = "1st"
-
-        int_Left = 309
 
         '＜＜＜ 指定の高さだけ上がりきったら、下がって、停止 ＞＞＞
         int_Top = picRClear.Top
@@ -215,8 +203,7 @@ Partial Public Class frmGearTypeCalc
             End If
 
             '■値を設定していく
-            obj = picR(int_loop)
-            W040_数字表示処理(obj, pubint_現表示値R(int_loop), Val(arry_表示値(int_loop)))
+            W040_数字表示処理(picR(int_loop), pubint_現表示値R(int_loop), Val(arry_表示値(int_loop)))
             pubint_現表示値R(int_loop) = Val(arry_表示値(int_loop))
         Next
 
@@ -237,8 +224,6 @@ Partial Public Class frmGearTypeCalc
         Dim int_Current As Integer
         Dim Duration As Integer
         Dim str_1st As String
-        Dim obj_L As Object
-        Dim obj_U As Object
         Dim arry_表示値(0 To 21) As String
 
 
@@ -265,12 +250,10 @@ Partial Public Class frmGearTypeCalc
                 str_1st = "2nd"
             End If
 
-            obj_L = picレバー(int_loop)
             ' Lever n takes R digit n + carriage position - 1, so position 3 puts R(3) on lever 1;
             ' with positions 1 to 10 the highest index read is 19, inside R's 1 to 20.
-            W030_レバーセット処理(obj_L, int_loop, pubint_現表示値R(int_loop + pubint_現在桁位置 - 1))
-            obj_U = picU(int_loop)
-            W040_数字表示処理(obj_U, pubint_現表示値U(int_loop), pubint_現表示値R(int_loop + pubint_現在桁位置 - 1))
+            W030_レバーセット処理(picレバー(int_loop), int_loop, pubint_現表示値R(int_loop + pubint_現在桁位置 - 1))
+            W040_数字表示処理(picU(int_loop), pubint_現表示値U(int_loop), pubint_現表示値R(int_loop + pubint_現在桁位置 - 1))
             pubint_現表示値U(int_loop) = pubint_現表示値R(int_loop + pubint_現在桁位置 - 1)
 
         Next
@@ -288,8 +271,7 @@ Partial Public Class frmGearTypeCalc
                 str_1st = "2nd"
             End If
 
-            obj_U = picR(int_loop)
-            W040_数字表示処理(obj_U, pubint_現表示値R(int_loop), 0)
+            W040_数字表示処理(picR(int_loop), pubint_現表示値R(int_loop), 0)
             pubint_現表示値R(int_loop) = 0
         Next
 
@@ -304,14 +286,11 @@ Partial Public Class frmGearTypeCalc
 
     Private Sub picハンドル_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles picハンドル.MouseClick
 
-        Dim _val As Double = 0D
         Dim int_loop As Integer
-        Dim pt As New System.Drawing.Point(e.X, e.Y)
-        Dim obj As Object
 
         ' The crank hit area is X 61 to 87 and Y 1 to 25 within the handle image; MouseMove tests
         ' the same bounds for the hand cursor, so change both together.
-        If pt.X > 60 And pt.X < 88 And pt.Y > 0 And pt.Y < 26 Then
+        If e.X > 60 And e.X < 88 And e.Y > 0 And e.Y < 26 Then
 
             ' Disabled while the frames play, because DoEvents inside the loop would otherwise let
             ' a second click start a turn mid-animation.
@@ -335,8 +314,6 @@ Partial Public Class frmGearTypeCalc
 
                     W930_サウンド_シャッ_再生処理()
 
-                    obj = picL(pubint_現在桁位置)
-
                     ' In ÷ mode a forward turn passes "減算" to W150 while W160 still gets "加算"; the
                     ' right button below flips the same way.
                     Select Case pubstr_乗除区分
@@ -357,8 +334,6 @@ Partial Public Class frmGearTypeCalc
 
                     W930_サウンド_シャッ_再生処理()
 
-                    obj = picL(pubint_現在桁位置)
-
                     Select Case pubstr_乗除区分
                         Case "÷"
                             W150_回転と回転結果の表示処理("除算")
@@ -375,12 +350,10 @@ Partial Public Class frmGearTypeCalc
     End Sub
 
     Private Sub picハンドル_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles picハンドル.MouseMove
-        Dim pt As New System.Drawing.Point(e.X, e.Y)
+        test_lblＸ座標.Text = e.X
+        test_lblＹ座標.Text = e.Y
 
-        test_lblＸ座標.Text = pt.X
-        test_lblＹ座標.Text = pt.Y
-
-        If pt.X > 60 And pt.X < 88 And pt.Y > 0 And pt.Y < 26 Then
+        If e.X > 60 And e.X < 88 And e.Y > 0 And e.Y < 26 Then
             Cursor.Current = Cursors.Hand
         Else
             Cursor.Current = Cursors.Default
@@ -489,13 +462,11 @@ Partial Public Class frmGearTypeCalc
     Private Sub pic乗除ＳＷ_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pic乗除ＳＷ.MouseMove
         Dim intMinX As Integer = 646
         Dim intMaxX As Integer = 680
-        Dim intX As Integer
 
-        intX = e.X
         If pubstr_ＳＷ乗除 = "on" Then
             ' e.X is relative to the switch, which itself moves, so the new Left is the old Left
             ' plus the pointer's travel since the grab offset recorded on MouseDown.
-            pubint_乗除ＳＷ座標X = pic乗除ＳＷ.Left + intX - pubint_StartX
+            pubint_乗除ＳＷ座標X = pic乗除ＳＷ.Left + e.X - pubint_StartX
             If pubint_乗除ＳＷ座標X > intMaxX Then pubint_乗除ＳＷ座標X = intMaxX
             If pubint_乗除ＳＷ座標X < intMinX Then pubint_乗除ＳＷ座標X = intMinX
             pic乗除ＳＷ.Left = pubint_乗除ＳＷ座標X
@@ -569,11 +540,8 @@ Partial Public Class frmGearTypeCalc
         Dim intMinX As Integer = 646
         Dim intMaxX As Integer = 680
 
-        Dim intX As Integer
-
-        intX = e.X
         If pubstr_ＳＷ処理速度 = "on" Then
-            pubint_処理速度ＳＷ座標X = pic処理速度ＳＷ.Left + intX - pubint_StartX
+            pubint_処理速度ＳＷ座標X = pic処理速度ＳＷ.Left + e.X - pubint_StartX
             If pubint_処理速度ＳＷ座標X > intMaxX Then pubint_処理速度ＳＷ座標X = intMaxX
             If pubint_処理速度ＳＷ座標X < intMinX Then pubint_処理速度ＳＷ座標X = intMinX
             pic処理速度ＳＷ.Left = pubint_処理速度ＳＷ座標X
@@ -597,11 +565,8 @@ Partial Public Class frmGearTypeCalc
         Dim intMinX As Integer = 469
         Dim intMaxX As Integer = 613
 
-        Dim intX As Integer
-
-        intX = e.X
         If pubstr_ＳＷ上小数点 = "on" Then
-            pubint_上小数点座標X = pic指針U.Left + intX - pubint_StartX
+            pubint_上小数点座標X = pic指針U.Left + e.X - pubint_StartX
             If pubint_上小数点座標X > intMaxX Then pubint_上小数点座標X = intMaxX
             If pubint_上小数点座標X < intMinX Then pubint_上小数点座標X = intMinX
             pic指針U.Left = pubint_上小数点座標X
@@ -611,9 +576,7 @@ Partial Public Class frmGearTypeCalc
 
     Private Sub pic指針U_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles pic指針U.MouseUp
         Dim intMinX As Integer = 469
-        Dim intTmpPos As Integer
 
-        intTmpPos = pubint_上小数点位置
         ' Each decimal slot is 16 px wide, counted from the right: position 0 is the rightmost
         ' slot and 9 the leftmost; the two end slots are narrower because the drag is clamped to
         ' 469 to 613.
@@ -621,7 +584,7 @@ Partial Public Class frmGearTypeCalc
             '小数位置番号：0～9
             ' 6 0 . 0 1
 
-            Case 469 To 477
+            Case intMinX To 477
                 pubint_上小数点位置 = 9
             Case 478 To 493
                 pubint_上小数点位置 = 8
@@ -690,11 +653,8 @@ Partial Public Class frmGearTypeCalc
         Dim intMinX As Integer = 309 + pic計算機中部.Left
         Dim intMaxX As Integer = 613 + pic計算機中部.Left
 
-        Dim intX As Integer
-
-        intX = e.X
         If pubstr_ＳＷ右小数点 = "on" Then
-            pubint_右小数点座標X = pic指針R.Left + intX - pubint_StartX
+            pubint_右小数点座標X = pic指針R.Left + e.X - pubint_StartX
             If pubint_右小数点座標X > intMaxX Then pubint_右小数点座標X = intMaxX
             If pubint_右小数点座標X < intMinX Then pubint_右小数点座標X = intMinX
             pic指針R.Left = pubint_右小数点座標X

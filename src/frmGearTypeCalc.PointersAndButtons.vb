@@ -18,7 +18,7 @@ Partial Public Class frmGearTypeCalc
         int_X = pubint_右小数点座標X
 
         ' 右小数点位置（０～１９）の設定
-        If (int_X >= 309 + pic計算機中部.Left And int_X <= 317 + pic計算機中部.Left) Then
+        If (int_X >= int_base + pic計算機中部.Left And int_X <= 317 + pic計算機中部.Left) Then
             ' Slot 19 is the leftmost of 20 slots, each 16 px wide, running from 7 px left to 8 px
             ' right of its snap point. The end slots are shorter, 309..317 and 606..613. A
             ' coordinate that matches no range leaves pubint_右小数点位置 at its previous value.
@@ -121,7 +121,6 @@ Partial Public Class frmGearTypeCalc
     ''********************************************************************************
     Private Sub pic指針L_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic指針L.MouseMove
 
-        Dim int_StartX As Integer
         Dim int_min As Integer      ' 最小値
         Dim int_max As Integer      ' 最大値
 
@@ -129,12 +128,11 @@ Partial Public Class frmGearTypeCalc
         ' the panel, moved into form coordinates.
         int_min = 101 + pic計算機中部.Left
         int_max = 244 + pic計算機中部.Left
-        int_StartX = e.X
 
         If pubstr_ＳＷ左小数点 = "on" Then
 
             ' 左小数点座標（Ｘ方向）
-            pubint_左小数点座標X = pic指針L.Left + int_StartX - pubint_StartX
+            pubint_左小数点座標X = pic指針L.Left + e.X - pubint_StartX
 
             ' 範囲内にあるようにする
             If pubint_左小数点座標X > int_max Then pubint_左小数点座標X = int_max
@@ -167,7 +165,7 @@ Partial Public Class frmGearTypeCalc
 
 
         ' 左小数点位置（０～９）の設定
-        If (int_X >= 101 + pic計算機中部.Left And int_X <= 108 + pic計算機中部.Left) Then
+        If (int_X >= int_base + pic計算機中部.Left And int_X <= 108 + pic計算機中部.Left) Then
             pubint_左小数点位置 = 9
         ElseIf (int_X >= 109 + pic計算機中部.Left And int_X <= 124 + pic計算機中部.Left) Then
             pubint_左小数点位置 = 8
@@ -248,10 +246,8 @@ Partial Public Class frmGearTypeCalc
     Private Sub cmd左シフト_Click(ByVal sender As System.Object, _
     ByVal e As System.EventArgs) Handles cmd左シフト.Click
 
-        Dim Marker_Left_Shift As String = ""
-
         ' シフト１ボタンの整数左シフト処理を行う
-        W110_右ダイヤルの１桁左シフト処理(Marker_Left_Shift)
+        W110_右ダイヤルの１桁左シフト処理("")
 
     End Sub
 
@@ -263,10 +259,8 @@ Partial Public Class frmGearTypeCalc
     Private Sub cmd右シフト_Click(ByVal sender As System.Object, _
     ByVal e As System.EventArgs) Handles cmd右シフト.Click
 
-        Dim Marker_Right_Shift As String = ""
-
         ' シフト１ボタンの整数右シフト処理を行う
-        W120_右ダイヤルの１桁右シフト処理(Marker_Right_Shift)
+        W120_右ダイヤルの１桁右シフト処理("")
 
 
     End Sub
