@@ -268,8 +268,8 @@ Public Class frmSoroban
     End Sub
 
     ''' <summary>
-    ''' All fifteen column handlers share this shape. Only 桁 differs, and it must equal that
-    ''' column's index in pic桁.
+    ''' All fifteen column handlers share this shape. Only the column number passed differs, and it
+    ''' must equal that column's index in pic桁.
     ''' </summary>
     Private Sub pic桁00_MouseDown _
                 ( _
@@ -278,15 +278,11 @@ Public Class frmSoroban
                 ) Handles pic桁00.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 0
         ' Y comes from the cursor in form client coordinates, not from e.Y. Columns start at Y =
         ' 12, so e.Y would be 12 smaller than the value P110_盤上操作 receives.
-        yyy = pt.Y
         ' Any button other than left or right passes an empty bt.
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
@@ -294,7 +290,7 @@ Public Class frmSoroban
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        P110_盤上操作(桁, bt, yyy)
+        P110_盤上操作(0, bt, pt.Y)
 
     End Sub
 
@@ -305,20 +301,16 @@ Public Class frmSoroban
                     ) Handles pic桁01.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 1
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(1, bt, pt.Y)
 
     End Sub
 
@@ -329,20 +321,16 @@ Public Class frmSoroban
                     ) Handles pic桁02.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 2
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(2, bt, pt.Y)
 
     End Sub
 
@@ -353,20 +341,16 @@ Public Class frmSoroban
                     ) Handles pic桁03.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 3
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(3, bt, pt.Y)
 
     End Sub
 
@@ -377,20 +361,16 @@ Public Class frmSoroban
                     ) Handles pic桁04.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 4
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(4, bt, pt.Y)
 
     End Sub
 
@@ -401,20 +381,16 @@ Public Class frmSoroban
                     ) Handles pic桁05.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 5
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(5, bt, pt.Y)
 
     End Sub
 
@@ -425,20 +401,16 @@ Public Class frmSoroban
                     ) Handles pic桁06.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 6
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(6, bt, pt.Y)
 
     End Sub
 
@@ -449,20 +421,16 @@ Public Class frmSoroban
                     ) Handles pic桁07.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 7
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(7, bt, pt.Y)
 
     End Sub
 
@@ -473,20 +441,16 @@ Public Class frmSoroban
                     ) Handles pic桁08.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 8
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(8, bt, pt.Y)
 
     End Sub
 
@@ -497,20 +461,16 @@ Public Class frmSoroban
                     ) Handles pic桁09.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 9
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(9, bt, pt.Y)
 
     End Sub
 
@@ -521,20 +481,16 @@ Public Class frmSoroban
                     ) Handles pic桁10.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 10
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(10, bt, pt.Y)
 
     End Sub
 
@@ -545,20 +501,16 @@ Public Class frmSoroban
                     ) Handles pic桁11.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 11
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(11, bt, pt.Y)
     End Sub
 
     Private Sub pic桁12_MouseDown _
@@ -568,20 +520,16 @@ Public Class frmSoroban
                     ) Handles pic桁12.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 12
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(12, bt, pt.Y)
 
     End Sub
 
@@ -592,20 +540,16 @@ Public Class frmSoroban
                     ) Handles pic桁13.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 13
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(13, bt, pt.Y)
 
     End Sub
 
@@ -616,20 +560,16 @@ Public Class frmSoroban
                     ) Handles pic桁14.MouseDown
 
         Dim pt As System.Drawing.Point
-        Dim yyy As Integer
         Dim bt As String
-        Dim 桁 As Integer
         pt = PointToClient(Windows.Forms.Cursor.Position)
         bt = ""
-        桁 = 14
-        yyy = pt.Y
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Left
                 bt = "左"
             Case Windows.Forms.MouseButtons.Right
                 bt = "右"
         End Select
-        Call P110_盤上操作(桁, bt, yyy)
+        Call P110_盤上操作(14, bt, pt.Y)
 
     End Sub
 
@@ -761,11 +701,10 @@ Public Class frmSoroban
 
         Dim 計算結果 As Double
         Dim i As Integer '作業用index
-        Dim wa As Integer '計算後の値の小数点の位置
+        Dim 小数点位置 As Integer '計算後の値の小数点の位置
         Dim 長さ As Integer '計算後の値の桁数
-        Dim sss As Integer '計算後の値の左の桁数
-        Dim kkk As Integer '計算後の値の右の桁数
-        Dim ppp As Integer '計算後の値は仮想算盤の左から何桁目に対応するか
+        Dim 整数桁数 As Integer '計算後の値の左の桁数
+        Dim 先頭桁 As Integer '計算後の値は仮想算盤の左から何桁目に対応するか
         Dim 数値 As String '計算後の値
 
         ' Val reads only the leading number in the text, and empty or non-numeric text counts as
@@ -796,15 +735,14 @@ Public Class frmSoroban
         数値 = Format(Math.Abs(計算結果), "0.000")
         長さ = Len(数値)
         ' Format "0.000" always gives three decimals, rounded. Example: 12.5 becomes "12.500", so
-        ' 長さ = 6, wa = 3, sss = 2, kkk = 3, ppp = 6.
-        wa = InStr(数値, ".")
-        sss = wa - 1
-        kkk = 長さ - wa
-        ' The integer digits fill columns ppp to 7 and the decimals fill columns 8 onward. For ppp
+        ' 長さ = 6, 小数点位置 = 3, 整数桁数 = 2, 先頭桁 = 6.
+        小数点位置 = InStr(数値, ".")
+        整数桁数 = 小数点位置 - 1
+        ' The integer digits fill columns 先頭桁 to 7 and the decimals fill columns 8 onward. For 先頭桁
         ' to stay at 0 or above, the integer part can have at most 8 characters. A longer one is
         ' not placed, and the beads stay as they were.
-        ppp = 8 - sss
-        If ppp < 0 Then
+        先頭桁 = 8 - 整数桁数
+        If 先頭桁 < 0 Then
             MsgBox("計算結果の整数部が８桁を超えるため、算盤に置けません。", MsgBoxStyle.Exclamation, Me.Text)
             Exit Sub
         End If
@@ -813,18 +751,18 @@ Public Class frmSoroban
         ' from earlier input.
         P100_ご破算で願いましては()
 
-        For i = 1 To sss
+        For i = 1 To 整数桁数
             ' Mid is 1-based, so i = 1 is the first character. In the example, "1" goes to column
             ' 6 and "2" to column 7.
-            pic桁(ppp + i - 1).Image = pic珠(CInt(Mid(数値, i, 1))).Image
-            int値(ppp + i - 1) = CInt(Val(Mid(数値, i, 1)))
+            pic桁(先頭桁 + i - 1).Image = pic珠(CInt(Mid(数値, i, 1))).Image
+            int値(先頭桁 + i - 1) = CInt(Val(Mid(数値, i, 1)))
         Next i
 
-        For i = wa + 1 To 長さ
-            ' The first decimal (i = wa + 1) lands on column 8. With three decimals, they fill
+        For i = 小数点位置 + 1 To 長さ
+            ' The first decimal (i = 小数点位置 + 1) lands on column 8. With three decimals, they fill
             ' columns 8, 9 and 10.
-            pic桁(8 + i - wa - 1).Image = pic珠(CInt(Mid(数値, i, 1))).Image
-            int値(8 + i - wa - 1) = CInt(Val(Mid(数値, i, 1)))
+            pic桁(8 + i - 小数点位置 - 1).Image = pic珠(CInt(Mid(数値, i, 1))).Image
+            int値(8 + i - 小数点位置 - 1) = CInt(Val(Mid(数値, i, 1)))
         Next i
 
     End Sub
@@ -843,8 +781,6 @@ Public Class frmSoroban
                         ByVal e As System.Windows.Forms.MouseEventArgs _
                     ) Handles pic外枠.MouseClick
 
-        Dim 結果 As Boolean
-
         Select Case e.Button
             Case Windows.Forms.MouseButtons.Right
                 ' Where the drive, the folder or the program is missing, the right click does
@@ -856,7 +792,7 @@ Public Class frmSoroban
                     ChDir("C:\Program Files (x86)\Microsoft Visual Studio 8\Common7\IDE\")
                     Application.DoEvents()
 
-                    結果 = Shell("C:\Program Files (x86)\Microsoft Visual Studio 8\Common7\IDE\devenv.exe C:\AnVb\VBAP2005\soroban\soroban.vbproj", AppWinStyle.NormalFocus)
+                    Shell("C:\Program Files (x86)\Microsoft Visual Studio 8\Common7\IDE\devenv.exe C:\AnVb\VBAP2005\soroban\soroban.vbproj", AppWinStyle.NormalFocus)
                 Catch ex As System.IO.IOException
                 End Try
 
@@ -882,8 +818,6 @@ Public Class frmSoroban
                         ByVal e As System.Windows.Forms.MouseEventArgs _
                     ) Handles pic外枠.MouseMove
 
-        Dim ptカーソル座標 As Point
-        ptカーソル座標 = New Point(e.X, e.Y)
         ' pic外枠 sits at 0,0, so e.X and e.Y are also form client coordinates. Adding the offset
         ' from the grab point keeps the same spot of the frame under the cursor while it moves.
         If (e.Button And Windows.Forms.MouseButtons.Left) = Windows.Forms.MouseButtons.Left Then
@@ -899,7 +833,7 @@ Public Class frmSoroban
         Else
             ' Inside this box the cursor is the default one. Everywhere else on the frame the
             ' open-hand cursor shows.
-            If ptカーソル座標.X > 280 And ptカーソル座標.X < 460 And (ptカーソル座標.Y > 80 And ptカーソル座標.Y < 270) Then
+            If e.X > 280 And e.X < 460 And (e.Y > 80 And e.Y < 270) Then
                 '通常のカーソルにしてみる
                 System.Windows.Forms.Cursor.Current = Cursors.Default
             Else
