@@ -5,13 +5,11 @@ Public Class frmParts
     ''' </summary>
     Private Sub frmParts_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load '2014/12/04 Add
 
-        ' The red backgrounds of the picture boxes show through.
-        Me.TransparencyKey = Color.Red
-
         ' A 1×1 size keeps the form out of sight while it loads.
         Me.Width = 1
         Me.Height = 1
 
+        ' The red backgrounds of the picture boxes show through.
         Me.TransparencyKey = Color.Red      '透過する色を設定します。
 
         'TENコントロール配列にコントロールを設定
